@@ -1,0 +1,50 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 계산ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 편집ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 보기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 도움말ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 초기화ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 통계쟁이ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 함수쟁이ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 종료ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 복사ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 붙여넣기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 한칸지우기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 지우기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 히스토리삭제ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 일반용ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 공학용ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 천단위구분표시ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 창을항상위로ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 계산쟁이정보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblMemory As System.Windows.Forms.Label
+    Friend WithEvents lblOperator As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtEval As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents BtnNum0 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents BtnNum3 As System.Windows.Forms.Button
+    Friend WithEvents BtnNum2 As System.Windows.Forms.Button
+    Friend WithEvents BtnNum1 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+End Class
