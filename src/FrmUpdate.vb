@@ -28,9 +28,9 @@ Public Class FrmUpdate
 
     Private Sub FrmUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim srcVer As String() = CStr(getSrc("https://updates.example/calculator/version.txt")).Split(",")
-            Dim srcLog As String = getSrc("https://updates.example/calculator/changelog.txt")
-            Dim srcToU As String = getSrc("https://updates.example/calculator/privacy.txt")
+            Dim srcVer As String() = CStr(getSrc(My.Settings.UpdateServer & "version.txt")).Split(",")
+            Dim srcLog As String = getSrc(My.Settings.UpdateServer & "changelog.txt")
+            Dim srcToU As String = getSrc(My.Settings.UpdateServer & "privacy.txt")
             Disable(Me)
 
             CurrentVersionLabel.Text = Application.ProductVersion
@@ -92,7 +92,7 @@ Public Class FrmUpdate
 
 
     Private Sub UpdateButton_Click(sender As Object, e As EventArgs) Handles UpdateButton.Click
-        Dim srcVer As String() = CStr(getSrc("https://updates.example/calculator/version.txt")).Split(",")
+        Dim srcVer As String() = CStr(getSrc(My.Settings.UpdateServer & "version.txt")).Split(",")
 
         Try
             httpclient = New WebClient
@@ -124,7 +124,10 @@ Public Class FrmUpdate
     End Sub
 
     Private Function getSrc(ByVal url As String)
-        Return (New StreamReader(CType(CType(WebRequest.Create(url), HttpWebRequest).GetResponse(), HttpWebResponse).GetResponseStream)).ReadToEnd
+        ' The response is closed, which frees its connection for the next request.
+        Using res = CType(CType(WebRequest.Create(url), HttpWebRequest).GetResponse(), HttpWebResponse)
+            Return (New StreamReader(res.GetResponseStream)).ReadToEnd
+        End Using
     End Function
 
     Private Sub AutoUpdateCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles AutoUpdateCheckBox.CheckedChanged

@@ -30,12 +30,14 @@ Partial Public Class MainForm
     End Sub
     ''' <summary>
     ''' Blocks until the whole response is read. Request and network exceptions go to the caller.
+    ''' The response is closed, which frees its connection for the next request.
     ''' </summary>
     Private Function getSrc(ByVal url As String)
         Dim req = DirectCast(HttpWebRequest.Create(url), HttpWebRequest)
-        Dim res = DirectCast(req.GetResponse(), HttpWebResponse)
-        Dim sr As StreamReader = New StreamReader(res.GetResponseStream())
-        Return sr.ReadToEnd()
+        Using res = DirectCast(req.GetResponse(), HttpWebResponse)
+            Dim sr As StreamReader = New StreamReader(res.GetResponseStream())
+            Return sr.ReadToEnd()
+        End Using
     End Function
 
     '============================================================================= [2007-12-11]
@@ -89,6 +91,7 @@ Partial Public Class MainForm
                     OldValue = CurValue
                     fOldValue = fCurValue
                 Else '                                                  '결과 나왔을 때
+                    State = StateType.StateNothing
                     OldPointPos = 0
                     OldValue = 0
                     fOldValue = 0

@@ -68,6 +68,7 @@ Partial Public Class MainForm
             ApplyDouble()
             lblOperator.Text = Nothing
             tOperator = OperatorType.OperatorNothing
+            State = StateType.StateResult
         Catch ex As Exception
             txtResult.Text = "<오류 : " & ex.Message & ">"
             State = StateType.StateInError : tOperator = OperatorType.OperatorNothing : Exit Sub

@@ -58,7 +58,7 @@ Partial Public Class MainForm
                 FrmFunction.ToolStripStatusLabel1.Text = "'" & Val(b) & "'" & " 를  x 에 대입하여 계산한 결과입니다."
             End If
         Else
-            If Val(b).ToString.EndsWith(0) = True Or Val(b).ToString.EndsWith(1) = True Or Val(b).ToString.EndsWith(3) = True Or Val(b).ToString.EndsWith(6) = True Or Val(b).ToString.EndsWith(7) = True Or Val(b).ToString.EndsWith(8) = True Then
+            If Val(FrmFunction.TextBox1.Text).ToString.EndsWith(0) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(1) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(3) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(6) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(7) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(8) = True Then
                 FrmFunction.ToolStripStatusLabel1.Text = "'" & Val(FrmFunction.TextBox1.Text) & "'" & " 을  x 에 대입하여 계산한 결과입니다."
             Else
                 FrmFunction.ToolStripStatusLabel1.Text = "'" & Val(FrmFunction.TextBox1.Text) & "'" & " 를  x 에 대입하여 계산한 결과입니다."
@@ -226,7 +226,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub UpdateChecker_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles UpdateChecker.DoWork
         Try
-            If CStr(getSrc("https://onedrive.live.com/download?cid=YOUR_CID&resid=YOUR_RESID&authkey=YOUR_AUTHKEY")).Split(",")(0) = Application.ProductVersion Then Exit Sub
+            If CStr(getSrc(My.Settings.UpdateServer & "version.txt")).Split(",")(0) = Application.ProductVersion Then Exit Sub
             If (From childForm As FrmUpdate In Application.OpenForms.OfType(Of FrmUpdate)()).Any Then Exit Sub
 
             FrmUpdate.ShowDialog()

@@ -16,6 +16,7 @@ Partial Public Class MainForm
 
     Enum StateType
         StateNothing
+        StateInNumber = StateNothing
         StateInOperator
         StateResult
         StateInError
