@@ -1,0 +1,38 @@
+<Collection("Calculator")>
+Public Class MainFormTests
+
+    <Fact>
+    Public Sub Keys_compute_as_a_user_types_them()
+        Assert.Equal("42.", Press("C", "1", "2", "+", "3", "0", "="))
+        Assert.Equal("5.", Press("C", "2", "+", "3", "+"))
+        Assert.Equal("78.", Press("C", "2", "+", "3", "=", "7", "8"))
+    End Sub
+
+    <Fact>
+    Public Sub About_box_shows_the_version()
+        Dim version = WithDialog(Sub() Forms.MainForm.계산쟁이정보ToolStripMenuItem.PerformClick(),
+                                 Function(d) Forms.FrmAbout.LabelVersion.Text)
+        Assert.Equal("v1.0.0.0", version)
+    End Sub
+
+    <Fact>
+    Public Sub Bases_convert_the_shown_value()
+        Assert.Equal("1A.", Press("D", "C", "2", "6", "H"))
+        Assert.Equal("11010.", Press("B"))
+        Assert.Equal("26.", Press("D"))
+    End Sub
+
+    <Fact>
+    Public Sub Memory_keeps_the_average_of_what_was_stored_and_added()
+        Press("D", "C", "4", "MS", "6", "M+")
+        Assert.Equal("10.", Press("MR"))
+        Assert.Equal("5.", Press("AVE"))
+    End Sub
+
+    <Fact>
+    Public Sub Division_by_zero_stops_input_until_cleared()
+        Assert.Equal("∞", Press("D", "C", "1", "/", "0", "="))
+        Assert.Equal("∞", Press("7"))
+        Assert.Equal("7.", Press("C", "7"))
+    End Sub
+End Class
