@@ -235,6 +235,9 @@ Partial Public Class MainForm
     '============================================================================= [2007-12-08]
     Public Function FormatComma(ByVal sNumeric As String, Optional ByVal CommaLen As Integer = 3) As String
 
+        ' A leading minus sign stays out of the grouping: "-1234" becomes "-1,234", not "-,1,234".
+        If sNumeric.StartsWith("-") Then FormatComma = "-" & FormatComma(Mid(sNumeric, 2), CommaLen) : Exit Function
+
         ' UBound is 1 only when the text contains a point, so only the integer part gets grouped:
         ' "1234567.89" becomes "1,234,567.89".
         If UBound(Split(sNumeric, ".", 2)) Then

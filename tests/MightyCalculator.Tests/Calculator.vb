@@ -97,6 +97,8 @@ Friend Module Calculator
                               Case "M+" : f.Button34.PerformClick()
                               Case "MR" : f.Button16.PerformClick()
                               Case "AVE" : f.Button32.PerformClick()
+                              Case "+/-" : f.Button17.PerformClick()
+                              Case "1/x" : f.Button35.PerformClick()
                               Case Else : CType(f.Panel1.Controls("BtnNum" & key), Button).PerformClick()
                           End Select
                       Next

@@ -9,6 +9,12 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub Negative_numbers_keep_the_minus_out_of_the_thousands_groups()
+        Assert.Equal("-123.", Press("D", "C", "1", "2", "+/-", "3"))
+        Assert.Equal("-0.00813008130081301", Press("1/x"))
+    End Sub
+
+    <Fact>
     Public Sub About_box_shows_the_version()
         Dim version = WithDialog(Sub() Forms.MainForm.계산쟁이정보ToolStripMenuItem.PerformClick(),
                                  Function(d) Forms.FrmAbout.LabelVersion.Text)
