@@ -26,7 +26,7 @@ Partial Class FrmExcel
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.ComputeButton = New System.Windows.Forms.Button()
         Me.SettingsButton = New System.Windows.Forms.Button()
-        Me.ResultTextBox = New System.Windows.Forms.TextBox()
+        Me.MessageLabel = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'Label1
@@ -64,25 +64,22 @@ Partial Class FrmExcel
         Me.SettingsButton.Text = "설정"
         Me.SettingsButton.UseVisualStyleBackColor = True
         '
-        'ResultTextBox
+        'MessageLabel
         '
-        Me.ResultTextBox.Location = New System.Drawing.Point(12, 108)
-        Me.ResultTextBox.Multiline = True
-        Me.ResultTextBox.Name = "ResultTextBox"
-        Me.ResultTextBox.ReadOnly = True
-        Me.ResultTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.ResultTextBox.Size = New System.Drawing.Size(400, 240)
-        Me.ResultTextBox.TabIndex = 4
+        Me.MessageLabel.Location = New System.Drawing.Point(12, 108)
+        Me.MessageLabel.Name = "MessageLabel"
+        Me.MessageLabel.Size = New System.Drawing.Size(400, 23)
+        Me.MessageLabel.TabIndex = 4
         '
         'FrmExcel
         '
         Me.AcceptButton = Me.ComputeButton
-        Me.ClientSize = New System.Drawing.Size(424, 360)
+        Me.ClientSize = New System.Drawing.Size(424, 140)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.ComputeButton)
         Me.Controls.Add(Me.SettingsButton)
-        Me.Controls.Add(Me.ResultTextBox)
+        Me.Controls.Add(Me.MessageLabel)
         Me.Font = New System.Drawing.Font("Malgun Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -96,5 +93,5 @@ Partial Class FrmExcel
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents ComputeButton As System.Windows.Forms.Button
     Friend WithEvents SettingsButton As System.Windows.Forms.Button
-    Friend WithEvents ResultTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MessageLabel As System.Windows.Forms.Label
 End Class
