@@ -13,14 +13,8 @@ Imports System.Text
 Public Class ExcelApplication
     Public ReadOnly Property Workbooks As New ExcelWorkbooks()
 
-    Private shown As Boolean
-
-    Public Property Visible As Boolean
-        Get
-            Return shown
-        End Get
+    Public WriteOnly Property Visible As Boolean
         Set(ByVal value As Boolean)
-            shown = value
             If value AndAlso Workbooks.Last IsNot Nothing Then
                 Workbooks.Last.Worksheets(1).Save(Path.Combine(Path.GetTempPath(), "ExcelSheet.csv"))
             End If
@@ -89,10 +83,7 @@ Public Class ExcelRange
     ''' <summary>
     ''' Excel keeps a formula as the cell's content; this stand-in keeps it as written.
     ''' </summary>
-    Public Property Formula As Object
-        Get
-            Return Value
-        End Get
+    Public WriteOnly Property Formula As Object
         Set(ByVal value As Object)
             Me.Value = value
         End Set
