@@ -36,9 +36,13 @@ Public NotInheritable Class FrmAbout
     End Sub
 
     Private Sub FrmAbout_HelpButtonClicked(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.HelpButtonClicked
-        ' The relative file name resolves against the current working directory and opens in the
-        ' default PDF viewer; a missing file throws here.
-        Process.Start("계산쟁이 Quick Start Guide KO-KR.pdf")
+        ' The guide beside the program opens in the default PDF viewer; when it cannot be opened,
+        ' a message says so.
+        Try
+            Process.Start(IO.Path.Combine(Application.StartupPath, "계산쟁이 Quick Start Guide KO-KR.pdf"))
+        Catch ex As Exception
+            MessageBox.Show("도움말 파일을 열 수 없습니다.", "계산쟁이", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
     End Sub
 
 End Class

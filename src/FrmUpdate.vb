@@ -46,14 +46,15 @@ Public Class FrmUpdate
                 AutoUpdateCheckBox.CheckState = CheckState.Unchecked
             End If
 
-            If Not srcVer(0) > Application.ProductVersion Then
+            ' Compared as versions, part by part, so 1.10 is newer than 1.9.
+            If Not New Version(srcVer(0)) > New Version(Application.ProductVersion) Then
                 LatestVersionLabel.ForeColor = Color.DarkGray
                 LatestVersion.ForeColor = Color.DarkGray
                 StatusLabel.Text = "현재 가장 최신 버전의 계산쟁이를 사용하시고 계십니다."
                 StatusLabel.SetBounds(67, 224, 647, 32)
                 PercentLabel.Visible = False
                 UpdateButton.Enabled = False
-            ElseIf srcVer(0) > Application.ProductVersion Then
+            ElseIf New Version(srcVer(0)) > New Version(Application.ProductVersion) Then
                 LatestVersionLabel.ForeColor = Color.FromArgb(0, 122, 204)
                 LatestVersion.ForeColor = Color.FromArgb(0, 122, 204)
                 StatusLabel.Text = "최신 버전이 확인되었습니다. 지금 업데이트 하시겠습니까?"
@@ -80,7 +81,7 @@ Public Class FrmUpdate
 
             LatestVersionLabel.ForeColor = Color.DarkGray
             LatestVersion.ForeColor = Color.DarkGray
-            StatusLabel.Text = "현재 가장 최신 버전의 계산쟁이를 사용하시고 계십니다."
+            StatusLabel.Text = "최신 버전을 확인할 수 없습니다. 인터넷 연결을 확인해 주세요."
             StatusLabel.SetBounds(67, 224, 647, 32)
             PercentLabel.Visible = False
             CurrentVersionLabel.Text = Application.ProductVersion
@@ -92,9 +93,8 @@ Public Class FrmUpdate
 
 
     Private Sub UpdateButton_Click(sender As Object, e As EventArgs) Handles UpdateButton.Click
-        Dim srcVer As String() = CStr(getSrc(My.Settings.UpdateServer & "version.txt")).Split(",")
-
         Try
+            Dim srcVer As String() = CStr(getSrc(My.Settings.UpdateServer & "version.txt")).Split(",")
             httpclient = New WebClient
             AddHandler httpclient.DownloadFileCompleted, AddressOf Downloaded
             httpclient.DownloadFileAsync(New Uri(srcVer(1)), My.Computer.FileSystem.SpecialDirectories.Temp + "\MightyCalculator.msi")
@@ -113,12 +113,18 @@ Public Class FrmUpdate
         StatusLabel.Text = "업데이트에 필요한 파일을 다운로드 하는 중입니다."
     End Sub
 
-    Private Sub Downloaded()
-        StatusLabel.Text = "다운로드가 성공적으로 완료되었습니다."
-        If File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp + "\MightyCalculator.msi") Then
+    ''' <summary>
+    ''' A failed or cancelled download launches nothing, not even an older installer left in the
+    ''' temp folder, and gives the buttons back.
+    ''' </summary>
+    Private Sub Downloaded(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Error Is Nothing AndAlso Not e.Cancelled AndAlso File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp + "\MightyCalculator.msi") Then
+            StatusLabel.Text = "다운로드가 성공적으로 완료되었습니다."
             System.Diagnostics.Process.Start(My.Computer.FileSystem.SpecialDirectories.Temp + "\MightyCalculator.msi")
             Application.Exit()
         Else
+            UpdateButton.Enabled = True
+            CloseButton.Enabled = True
             MessageBox.Show("업데이트 파일을 찾을 수 없습니다.", "계산쟁이", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub

@@ -226,7 +226,9 @@ Partial Public Class MainForm
             End If
 
         Else
-            txtResult.Text = "0." & Microsoft.VisualBasic.Right(tStr, CurPointPos)
+            ' Fewer digits than places: the missing zeros go after the point, so CurValue 5 with
+            ' CurPointPos 2 shows 0.05, and -5 shows -0.05.
+            txtResult.Text = IIf(CurValue < 0, "-0.", "0.") & Microsoft.VisualBasic.Right(StrDup(CInt(CurPointPos), "0") & Math.Abs(CurValue), CurPointPos)
             fCurValue = CDbl(txtResult.Text)
         End If
 
@@ -262,11 +264,11 @@ Partial Public Class MainForm
 
             s = dbl
 
-            ' 지수표현
+            ' 지수표현: Decimal writes the value out in full, so 1E-05 goes on as 0.00001. A value
+            ' that Decimal or Int64 cannot hold ends in the Catch below as 0 with no point.
             If InStr(s, "E") <> 0 Then
-                PointPos = -1
-                MakeStringFromDouble = -1
-                Exit Function
+                PointPos = 0
+                s = CDec(dbl)
             End If
 
             If InStr(s, ".") <> 0 Then
@@ -499,12 +501,15 @@ Partial Public Class MainForm
 
 
         Catch ex As Exception
+            txtResult.Text = "<오류 : " & ex.Message & ">"
+            State = StateType.StateInError
+            Exit Sub
         End Try
 
         txtEval.AutoCompleteCustomSource.Add(txtEval.Text)
 
 
-        If (txtEval.Text.Contains("N") And Record <> Nothing) Or (txtEval.Text.Contains("n") And Record <> Nothing) Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtEval.Text, "(?i)\bN\b") And Record <> Nothing Then
             ' Picks the Korean object particle: numbers ending in 0, 1, 3, 6, 7 or 8 are read with
             ' a final consonant and take 을, the others take 를.
             If Record.ToString.EndsWith(0) Or

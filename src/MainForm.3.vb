@@ -166,8 +166,9 @@ Partial Public Class MainForm
 
         'Reset the memory indicator
         lblMemory.Text = Nothing
-        ' Clearing also empties memory and disables the recall button.
-        fMValue = 0
+        ' Clearing also empties memory, with its count for the average, and disables the recall
+        ' button.
+        fMValue = 0 : MRefCount = 0
         Button16.Enabled = False
 
         'Reset the state
@@ -410,6 +411,8 @@ Partial Public Class MainForm
         ' keeps on whole numbers.
         If Strings.Right(sNumber, 1) = "." Then _
           sNumber = Strings.Left(sNumber, Len(sNumber) - 1)
+        ' A leading minus sign negates the digits after it: "-1A" in base 16 is -26.
+        If Strings.Left(sNumber, 1) = "-" Then Return -ChangeNumberBaseTo10(Mid(sNumber, 2), Base)
         If Base = 10 Then
             ChangeNumberBaseTo10 = CDbl(sNumber)
         ElseIf Strings.InStr(sNumber, ".") = 0 Then
@@ -433,7 +436,8 @@ Partial Public Class MainForm
             Do While dblNum >= Base
                 _ChangeNumber10ToBase = Hex(dblNum Mod Base) & _
                                         _ChangeNumber10ToBase
-                dblNum = CDbl(CLng(dblNum) \ Base)
+                ' Int of the quotient also works past the Long range, such as 1E+22.
+                dblNum = Int(dblNum / Base)
             Loop
             If dblNum > 0 Then _
               _ChangeNumber10ToBase = Hex(dblNum) & _ChangeNumber10ToBase
@@ -462,6 +466,9 @@ Partial Public Class MainForm
     Private Function ChangeNumber10ToBase(ByVal dblNum As Double, ByVal Base As Integer) As String
         If Base = 10 Then
             ChangeNumber10ToBase = CStr(dblNum)
+        ElseIf dblNum < 0 Then
+            ' A negative value is its magnitude after a minus sign: -2.5 in base 2 is "-10.1".
+            ChangeNumber10ToBase = "-" & ChangeNumber10ToBase(-dblNum, Base)
         ElseIf Int(dblNum) = dblNum Then
             ChangeNumber10ToBase = _ChangeNumber10ToBase(dblNum, Base)
         Else
@@ -483,12 +490,14 @@ Partial Public Class MainForm
             BtnNumC.Enabled = False : BtnNumD.Enabled = False : BtnNumE.Enabled = False
             BtnNumF.Enabled = False
             ' The display is read in the old NumberBase before NumberBase is updated. Updating it
-            ' first would misread the current text.
+            ' first would misread the current text. A message shown in the error state is neither
+            ' read nor given a point; ApplyDouble shows fCurValue or the message again.
+            If State <> StateType.StateInError Then _
             txtResult.Text = ChangeNumber10ToBase(ChangeNumberBaseTo10(txtResult.Text, _
                                               NumberBase), 2)
             NumberBase = 2 : ApplyDouble()
             ' Whole numbers are shown with a trailing point, as in the cleared display "0.".
-            If Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
+            If State <> StateType.StateInError AndAlso Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
         End If
 
     End Sub
@@ -501,9 +510,10 @@ Partial Public Class MainForm
             BtnNum9.Enabled = True : BtnNumA.Enabled = False : BtnNumB.Enabled = False
             BtnNumC.Enabled = False : BtnNumD.Enabled = False : BtnNumE.Enabled = False
             BtnNumF.Enabled = False
+            If State <> StateType.StateInError Then _
             txtResult.Text = ChangeNumberBaseTo10(txtResult.Text, NumberBase)
             NumberBase = 10 : ApplyDouble()
-            If Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
+            If State <> StateType.StateInError AndAlso Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
         End If
     End Sub
 
@@ -515,10 +525,11 @@ Partial Public Class MainForm
             BtnNum9.Enabled = False : BtnNumA.Enabled = False : BtnNumB.Enabled = False
             BtnNumC.Enabled = False : BtnNumD.Enabled = False : BtnNumE.Enabled = False
             BtnNumF.Enabled = False
+            If State <> StateType.StateInError Then _
             txtResult.Text = ChangeNumber10ToBase(ChangeNumberBaseTo10(txtResult.Text, _
                                               NumberBase), 8)
             NumberBase = 8 : ApplyDouble()
-            If Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
+            If State <> StateType.StateInError AndAlso Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
         End If
     End Sub
 
@@ -530,10 +541,11 @@ Partial Public Class MainForm
             BtnNum9.Enabled = True : BtnNumA.Enabled = True : BtnNumB.Enabled = True
             BtnNumC.Enabled = True : BtnNumD.Enabled = True : BtnNumE.Enabled = True
             BtnNumF.Enabled = True
+            If State <> StateType.StateInError Then _
             txtResult.Text = ChangeNumber10ToBase(ChangeNumberBaseTo10(txtResult.Text, _
                                               NumberBase), 16)
             NumberBase = 16 : ApplyDouble()
-            If Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
+            If State <> StateType.StateInError AndAlso Strings.InStr(txtResult.Text, ".") = 0 Then txtResult.Text += "."
         End If
     End Sub
 #End Region
@@ -556,8 +568,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
-        ' The check reads the displayed text, where "0." converts to 0.
-        If txtResult.Text = 0 Then MessageBox.Show("'0' 으로 나눌 수 없습니다.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
+        ' The check reads fCurValue, since the display may hold hex letters or a message.
+        If fCurValue = 0 Then MessageBox.Show("'0' 으로 나눌 수 없습니다.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
         '0으로 나눌 수 없음!
         fCurValue = 1 / fCurValue : ApplyDouble() : Record = Nothing
 

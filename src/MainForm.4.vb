@@ -19,10 +19,11 @@ Partial Public Class MainForm
             ' The button's handler runs first, so the hint built below reads Record as it stands
             ' after the evaluation.
             Button1_Click(Button1, e)
-            ' The N hint appears only when the expression mentions N in either case and Record
-            ' holds a value. And and Or evaluate every operand, but a Nothing Record only makes
-            ' its test false and never reaches ToString here.
-            If (txtEval.Text.Contains("N") = True And Not Record = Nothing) Or (txtEval.Text.Contains("n") = True And Not Record = Nothing) Then
+            ' The N hint appears only when the expression names the variable N in either case,
+            ' not a letter of a function such as Sin, and Record holds a value. And evaluates
+            ' both operands, but a Nothing Record only makes its test false and never reaches
+            ' ToString here.
+            If System.Text.RegularExpressions.Regex.IsMatch(txtEval.Text, "(?i)\bN\b") And Not Record = Nothing Then
                 ' The particle follows Korean grammar on the Sino-Korean reading of the last
                 ' digit: 영, 일, 삼, 육, 칠 and 팔 end in a consonant and take 을, while 이, 사, 오 and 구
                 ' take 를. For example, "12" ends in 2 (이) and gets 를, and "1.5" ends in 5 (오) and
@@ -229,7 +230,8 @@ Partial Public Class MainForm
             If CStr(getSrc(My.Settings.UpdateServer & "version.txt")).Split(",")(0) = Application.ProductVersion Then Exit Sub
             If (From childForm As FrmUpdate In Application.OpenForms.OfType(Of FrmUpdate)()).Any Then Exit Sub
 
-            FrmUpdate.ShowDialog()
+            ' The dialog opens on the UI thread, as the default instance that the menu opens.
+            Invoke(New MethodInvoker(Sub() FrmUpdate.ShowDialog()))
         Catch ex As Exception
 
         End Try
@@ -242,7 +244,7 @@ Partial Public Class MainForm
     Private Sub Button1_MouseHover(sender As Object, e As EventArgs) Handles Button1.MouseHover
         ' These are the same conditions and texts as after Enter in the expression box, so
         ' hovering repeats the last hint.
-        If (txtEval.Text.Contains("N") = True And Not Record = Nothing) Or (txtEval.Text.Contains("n") = True And Not Record = Nothing) Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtEval.Text, "(?i)\bN\b") And Not Record = Nothing Then
             If Record.ToString.EndsWith(0) = True Or Record.ToString.EndsWith(1) = True Or Record.ToString.EndsWith(3) = True Or Record.ToString.EndsWith(6) = True Or Record.ToString.EndsWith(7) = True Or Record.ToString.EndsWith(8) = True Then
                 ToolStripStatusLabel1.Text = "'" & Record & "'" & " 을 변수 N 에 대입하여 계산한 결과입니다."
             Else
@@ -331,7 +333,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub txtEval_MouseHover(sender As Object, e As EventArgs) Handles txtEval.MouseHover
-        If (txtEval.Text.Contains("N") = True And Not Record = Nothing) Or (txtEval.Text.Contains("n") = True And Not Record = Nothing) Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtEval.Text, "(?i)\bN\b") And Not Record = Nothing Then
             If Record.ToString.EndsWith(0) = True Or Record.ToString.EndsWith(1) = True Or Record.ToString.EndsWith(3) = True Or Record.ToString.EndsWith(6) = True Or Record.ToString.EndsWith(7) = True Or Record.ToString.EndsWith(8) = True Then
                 ToolStripStatusLabel1.Text = "'" & Record & "'" & " 을 변수 N 에 대입하여 계산한 결과입니다."
             Else

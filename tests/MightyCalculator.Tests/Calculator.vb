@@ -79,7 +79,7 @@ Friend Module Calculator
 
     ''' <summary>
     ''' Clicks the calculator's keys as a user would and gives back the display. "C" clears all,
-    ''' "D", "H" and "B" choose decimal, hexadecimal and binary.
+    ''' "D", "H" and "B" choose decimal, hexadecimal and binary, "," toggles the thousands groups.
     ''' </summary>
     Public Function Press(ParamArray keys() As String) As String
         Return UI(Function()
@@ -92,6 +92,9 @@ Friend Module Calculator
                               Case "B" : f.RadioButton1.PerformClick()
                               Case "+" : f.Button20.PerformClick()
                               Case "/" : f.Button23.PerformClick()
+                              Case "^" : f.Button26.PerformClick()
+                              Case "." : f.Button9.PerformClick()
+                              Case "," : f.천단위구분표시ToolStripMenuItem.PerformClick()
                               Case "=" : f.Button12.PerformClick()
                               Case "MS" : f.Button30.PerformClick()
                               Case "M+" : f.Button34.PerformClick()
@@ -108,26 +111,32 @@ Friend Module Calculator
 
     ''' <summary>
     ''' Opens a modal window with open, a click on the program's thread. Once the window runs, use
-    ''' reads it and may close it; it is closed in any case before this returns what use gave.
+    ''' reads it and may close it; it is closed in any case before this returns what use gave. A
+    ''' window that was shown before open, such as the dialog that open is clicked in, is not it.
     ''' </summary>
     Public Function WithDialog(Of T)(ByVal open As Action, ByVal use As Func(Of Form, T)) As T
         Return UI(Function()
+                      Dim shown = Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Visible).ToList()
                       Dim result As T
                       Dim failure As Exception = Nothing
-                      Dim look As Action = Nothing
-                      look = Sub()
-                                 Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(w) w.Modal AndAlso w.Visible)
-                                 If dialog Is Nothing Then Started.Value.BeginInvoke(look) : Return
-                                 Try
-                                     result = use(dialog)
-                                 Catch ex As Exception
-                                     failure = ex
-                                 Finally
-                                     If dialog.Visible Then dialog.Close()
-                                 End Try
-                             End Sub
-                      Started.Value.BeginInvoke(look)
-                      open()
+                      ' A timer looks for the window, also in the message loop of a modal window, and
+                      ' stops when open returns.
+                      Using look As New System.Windows.Forms.Timer With {.Interval = 10}
+                          AddHandler look.Tick, Sub()
+                                                    Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(w) w.Modal AndAlso w.Visible AndAlso Not shown.Contains(w))
+                                                    If dialog Is Nothing Then Return
+                                                    look.Stop()
+                                                    Try
+                                                        result = use(dialog)
+                                                    Catch ex As Exception
+                                                        failure = ex
+                                                    Finally
+                                                        If dialog.Visible Then dialog.Close()
+                                                    End Try
+                                                End Sub
+                          look.Start()
+                          open()
+                      End Using
                       If failure IsNot Nothing Then Throw failure
                       Return result
                   End Function)

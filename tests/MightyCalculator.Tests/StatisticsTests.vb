@@ -32,17 +32,20 @@ Public Class StatisticsTests
     <Fact>
     Public Sub The_settings_choose_the_statistics()
         SendToExcel("1")
-        ' Unticks SUM and MEDIAN, or ticks them again, and leaves the dialog with button.
+        ' Unticks SUM and MEDIAN, or ticks them again, and leaves the dialog with button, or with
+        ' the close box when button is Nothing.
         Dim settings = Function(checked As Boolean, button As String)
                            Return WithDialog(Sub() Forms.FrmExcel.SettingsButton.PerformClick(),
                                              Function(d)
                                                  Forms.FrmExcelSettings.SUMCheckBox.Checked = checked
                                                  Forms.FrmExcelSettings.MEDCheckBox.Checked = checked
-                                                 CType(d.Controls.Find(button, True)(0), Button).PerformClick()
+                                                 If button IsNot Nothing Then CType(d.Controls.Find(button, True)(0), Button).PerformClick()
                                                  Return Forms.FrmExcelSettings.SUMCheckBox.Checked
                                              End Function)
                        End Function
         Assert.True(settings(False, "Cancel_Button"))
+        Assert.Equal(14, SendToExcel("1 2").Length)
+        settings(False, Nothing)
         Assert.Equal(14, SendToExcel("1 2").Length)
         Assert.False(settings(False, "OK_Button"))
         Dim rows = SendToExcel("1 2")

@@ -9,21 +9,21 @@ Public Class UpdateTests
     ''' An update server of this test's own on 127.0.0.1: Python's static web server, serving
     ''' version.txt (the version given and the address of its installer), changelog.txt,
     ''' privacy.txt and the installer from a folder of its own. The UpdateServer setting points
-    ''' at it while it runs.
+    ''' at it while it runs. version.txt names installer, which may be a file that is not there.
     ''' </summary>
     Private NotInheritable Class Server
         Implements IDisposable
         Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Private ReadOnly Python As Process
 
-        Public Sub New(ByVal version As String)
+        Public Sub New(ByVal version As String, Optional ByVal installer As String = "setup.msi")
             Dim probe As New TcpListener(IPAddress.Loopback, 0)
             probe.Start()
             Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
             probe.Stop()
             Dim address = "http://127.0.0.1:" & port & "/"
             Directory.CreateDirectory(Folder)
-            File.WriteAllText(Path.Combine(Folder, "version.txt"), version & "," & address & "setup.msi")
+            File.WriteAllText(Path.Combine(Folder, "version.txt"), version & "," & address & installer)
             File.WriteAllText(Path.Combine(Folder, "changelog.txt"), "변경 내역 " & version)
             File.WriteAllText(Path.Combine(Folder, "privacy.txt"), "개인정보 취급 방침")
             File.WriteAllText(Path.Combine(Folder, "setup.msi"), "installer " & version)
@@ -47,6 +47,23 @@ Public Class UpdateTests
             PointUpdatesAt(NoServer)
         End Sub
     End Class
+
+    ''' <summary>
+    ''' Clicks 업데이트 once the dialog has loaded and, pumping messages until the buttons are
+    ''' enabled again, gives back the caption of the message box that it shows.
+    ''' </summary>
+    Private Shared Function ClickUpdate(ByVal f As Global.MightyCalculator.FrmUpdate) As String
+        Dim deadline = Date.Now.AddSeconds(20)
+        While Not f.UpdateButton.CanSelect AndAlso Date.Now < deadline
+            Application.DoEvents()
+        End While
+        Return WithDialog(Sub()
+                              f.UpdateButton.PerformClick()
+                              While Not f.CloseButton.Enabled AndAlso Date.Now < deadline
+                                  Application.DoEvents()
+                              End While
+                          End Sub, Function(m) m.Text)
+    End Function
 
     Private Shared Function CheckForUpdate(Of T)(ByVal read As Func(Of Global.MightyCalculator.FrmUpdate, T)) As T
         Return WithDialog(Sub() Forms.MainForm.업데이트확인ToolStripMenuItem.PerformClick(), Function(d) read(CType(d, Global.MightyCalculator.FrmUpdate)))
@@ -106,5 +123,32 @@ Public Class UpdateTests
             Assert.Equal("다운로드가 성공적으로 완료되었습니다.", status)
         End Using
         Assert.Equal("installer 9.0.0.0", File.ReadAllText(installer))
+    End Sub
+
+    <Fact>
+    Public Sub A_failed_download_launches_nothing_and_gives_the_buttons_back()
+        Dim installer = Path.Combine(Path.GetTempPath(), "MightyCalculator.msi")
+        File.WriteAllText(installer, "an older installer")
+        Dim server = New Server("9.0.0.0", "missing.msi")
+        Dim shown = CheckForUpdate(Function(f)
+                                       Dim missing = ClickUpdate(f)
+                                       Dim buttons = f.UpdateButton.Enabled AndAlso f.CloseButton.Enabled
+                                       server.Dispose()
+                                       Return {missing, buttons.ToString(), ClickUpdate(f)}
+                                   End Function)
+        Assert.Equal({"계산쟁이", "True", "계산쟁이"}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub The_start_up_check_opens_the_dialog_on_the_programs_thread()
+        Using New Server("9.0.0.0")
+            Assert.True(WithDialog(Sub()
+                                       Forms.MainForm.UpdateChecker.RunWorkerAsync()
+                                       While Forms.MainForm.UpdateChecker.IsBusy
+                                           Application.DoEvents()
+                                       End While
+                                   End Sub,
+                                   Function(d) d Is Forms.FrmUpdate))
+        End Using
     End Sub
 End Class
