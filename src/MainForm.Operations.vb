@@ -4,9 +4,9 @@ Partial Public Class MainForm
 
 #Region "필드"
     ''' <summary>
-    ''' Also serves as the limit on fraction digits in base conversion.
+    ''' Base conversion cuts a fraction once it has more digits than this.
     ''' </summary>
-    Public Const FLASHW_TIMERNOFG As Integer = &HC
+    Public Const FractionDigitLimit As Integer = 12
 
 #End Region
 
@@ -451,12 +451,12 @@ Partial Public Class MainForm
                     _ChangeNumber10ToBase = _ChangeNumber10ToBase & _
                                             Hex(Int(dblNum))
                     ' A fraction that never reaches zero is cut off, not rounded, once the string
-                    ' passes FLASHW_TIMERNOFG (12) characters, so at most 13 digits.
-                    If Len(_ChangeNumber10ToBase) > FLASHW_TIMERNOFG Then Exit Function
+                    ' passes FractionDigitLimit (12) characters, so at most 13 digits.
+                    If Len(_ChangeNumber10ToBase) > FractionDigitLimit Then Exit Function
                     dblNum = dblNum - Int(dblNum)
                 Else
                     _ChangeNumber10ToBase = _ChangeNumber10ToBase & "0"
-                    If Len(_ChangeNumber10ToBase) > FLASHW_TIMERNOFG Then Exit Function
+                    If Len(_ChangeNumber10ToBase) > FractionDigitLimit Then Exit Function
                 End If
             Loop
         End If

@@ -42,6 +42,7 @@ Partial Public Class MainForm
     ''' window comes to the foreground. With either one, uCount does not end the flashing.
     ''' </summary>
     Public Const FLASHW_TIMER = 4
+    Public Const FLASHW_TIMERNOFG = 12
 
     Public Sub New()
         InitializeComponent()
