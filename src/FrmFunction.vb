@@ -3,7 +3,8 @@ Public Class FrmFunction
     ''' <summary>
     ''' An entry holding N is a VBScript expression, evaluated with N bound to the calculator's
     ''' current value through the same ScriptControl calls as MainForm.Button1_Click, and
-    ''' MainForm.b keeps its value for the status line. Any other entry is read with Val.
+    ''' MainForm.FunctionArgument keeps its value for the status line. Any other entry is read
+    ''' with Val.
     ''' </summary>
     Private Function GetX() As Double
         Dim x As Double
@@ -12,7 +13,7 @@ Public Class FrmFunction
             oScript.Language = "VBScript"
             oScript.ExecuteStatement("Function Evaler()" & vbCrLf & "Dim N: N = " & MainForm.fCurValue & vbCrLf & "Evaler = CDbl(" + TextBox1.Text + ")" & vbCrLf & "End Function")
             x = oScript.Run("Evaler")
-            MainForm.b = x
+            MainForm.FunctionArgument = x
         Else
             x = Val(TextBox1.Text)
         End If

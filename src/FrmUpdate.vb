@@ -24,7 +24,7 @@ Public Class FrmUpdate
         End Select
     End Sub
 
-    Private WithEvents httpclient As WebClient
+    Private WithEvents DownloadClient As WebClient
 
     Private Sub FrmUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -95,9 +95,9 @@ Public Class FrmUpdate
     Private Sub UpdateButton_Click(sender As Object, e As EventArgs) Handles UpdateButton.Click
         Try
             Dim srcVer As String() = CStr(getSrc(My.Settings.UpdateServer & "version.txt")).Split(",")
-            httpclient = New WebClient
-            AddHandler httpclient.DownloadFileCompleted, AddressOf Downloaded
-            httpclient.DownloadFileAsync(New Uri(srcVer(1)), My.Computer.FileSystem.SpecialDirectories.Temp + "\MightyCalculator.msi")
+            DownloadClient = New WebClient
+            AddHandler DownloadClient.DownloadFileCompleted, AddressOf Downloaded
+            DownloadClient.DownloadFileAsync(New Uri(srcVer(1)), My.Computer.FileSystem.SpecialDirectories.Temp + "\MightyCalculator.msi")
             UpdateButton.Enabled = False
             CloseButton.Enabled = False
         Catch ex As Exception
@@ -105,7 +105,7 @@ Public Class FrmUpdate
         End Try
     End Sub
 
-    Private Sub dpc(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles httpclient.DownloadProgressChanged
+    Private Sub DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles DownloadClient.DownloadProgressChanged
         StatusLabel.SetBounds(117, 224, 647, 32)
         PercentLabel.Visible = True
         PercentLabel.Text = e.ProgressPercentage & " %"

@@ -4,7 +4,7 @@ Imports System.Globalization
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Public b As Object
+    Public FunctionArgument As Object
     ''' <summary>
     ''' The hints read this as the value substituted for N. Nothing means there is no value to show.
     ''' </summary>
@@ -53,10 +53,10 @@ Partial Public Class MainForm
     Private Sub txtResult_TextChanged(sender As Object, e As EventArgs) Handles txtResult.TextChanged
         If FrmFunction.TextBox1.Text.Contains("N") = True Then
             ' The 을/를 choice uses the same last-digit rule as the N hints.
-            If Val(b).ToString.EndsWith(0) = True Or Val(b).ToString.EndsWith(1) = True Or Val(b).ToString.EndsWith(3) = True Or Val(b).ToString.EndsWith(6) = True Or Val(b).ToString.EndsWith(7) = True Or Val(b).ToString.EndsWith(8) = True Then
-                FrmFunction.ToolStripStatusLabel1.Text = "'" & Val(b) & "'" & " 을  x 에 대입하여 계산한 결과입니다."
+            If Val(FunctionArgument).ToString.EndsWith(0) = True Or Val(FunctionArgument).ToString.EndsWith(1) = True Or Val(FunctionArgument).ToString.EndsWith(3) = True Or Val(FunctionArgument).ToString.EndsWith(6) = True Or Val(FunctionArgument).ToString.EndsWith(7) = True Or Val(FunctionArgument).ToString.EndsWith(8) = True Then
+                FrmFunction.ToolStripStatusLabel1.Text = "'" & Val(FunctionArgument) & "'" & " 을  x 에 대입하여 계산한 결과입니다."
             Else
-                FrmFunction.ToolStripStatusLabel1.Text = "'" & Val(b) & "'" & " 를  x 에 대입하여 계산한 결과입니다."
+                FrmFunction.ToolStripStatusLabel1.Text = "'" & Val(FunctionArgument) & "'" & " 를  x 에 대입하여 계산한 결과입니다."
             End If
         Else
             If Val(FrmFunction.TextBox1.Text).ToString.EndsWith(0) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(1) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(3) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(6) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(7) = True Or Val(FrmFunction.TextBox1.Text).ToString.EndsWith(8) = True Then

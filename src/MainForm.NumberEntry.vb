@@ -7,15 +7,15 @@ Partial Public Class MainForm
     '============================================================================= [2007-12-08]
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim ObjString As Control, ObjNum As Integer = 0
-        For Each ObjString In Me.Controls
+        Dim ObjControl As Control, ObjNum As Integer = 0
+        For Each ObjControl In Me.Controls
             ' A FocusHooker is attached to every Button and TextBox except txtEval. The array
             ' grows by one element for each control.
-            If TypeOf ObjString Is Button Or TypeOf ObjString Is TextBox Then
-                If ObjString IsNot txtEval Then
+            If TypeOf ObjControl Is Button Or TypeOf ObjControl Is TextBox Then
+                If ObjControl IsNot txtEval Then
                     ReDim Preserve FocusHook(ObjNum)
                     FocusHook(ObjNum) = New FocusHooker
-                    FocusHook(ObjNum).oObj = ObjString
+                    FocusHook(ObjNum).oObj = ObjControl
                     ObjNum += 1
                 End If
             End If
