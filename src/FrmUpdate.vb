@@ -131,7 +131,7 @@ Public Class FrmUpdate
 
     Private Function getSrc(ByVal url As String)
         ' The response is closed, which frees its connection for the next request.
-        Using res = CType(CType(WebRequest.Create(url), HttpWebRequest).GetResponse(), HttpWebResponse)
+        Using res = WebRequest.Create(url).GetResponse()
             Return (New StreamReader(res.GetResponseStream)).ReadToEnd
         End Using
     End Function

@@ -261,9 +261,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button30_MouseHover(sender As Object, e As EventArgs) Handles Button30.MouseHover
-        ' The string is converted to a number for this comparison, so in effect the test is
-        ' fMValue = 0.
-        If fMValue.ToString = 0 Then
+        If fMValue = 0 Then
             ToolStripStatusLabel1.Text = "메모리에 값을 대입합니다. (Memory Set)"
         Else
             ToolStripStatusLabel1.Text = "현재 메모리에 저장된 값은 " & Val(fMValue) & " 입니다."
@@ -271,7 +269,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button34_MouseHover(sender As Object, e As EventArgs) Handles Button34.MouseHover
-        If fMValue.ToString = 0 Then
+        If fMValue = 0 Then
             ToolStripStatusLabel1.Text = "메모리에 값을 더합니다."
         Else
             ToolStripStatusLabel1.Text = "메모리에 저장된 " & Val(fMValue) & " 에 결과 값을 더합니다."
@@ -279,7 +277,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button33_MouseHover(sender As Object, e As EventArgs) Handles Button33.MouseHover
-        If fMValue.ToString = 0 Then
+        If fMValue = 0 Then
             ToolStripStatusLabel1.Text = "메모리에서 값을 뺍니다."
         Else
             ToolStripStatusLabel1.Text = "메모리에 저장된 " & Val(fMValue) & " 에서 결과 값을 뺍니다."
@@ -287,7 +285,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button32_MouseHover(sender As Object, e As EventArgs) Handles Button32.MouseHover
-        If fMValue.ToString = 0 Then
+        If fMValue = 0 Then
             ToolStripStatusLabel1.Text = "메모리에 저장된 값의 평균을 계산합니다."
         Else
             ToolStripStatusLabel1.Text = "메모리에 저장된 " & Val(fMValue) & " 의 평균을 계산합니다."

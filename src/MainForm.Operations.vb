@@ -272,14 +272,14 @@ Partial Public Class MainForm
         ' Nothing is 0 for a Double, so the "M" marker, and with it the recall button, appears
         ' only when memory is non-zero.
         lblMemory.Text = IIf(fMValue <> Nothing, "M", "")
-        Button16.Enabled = CBool(lblMemory.Text = "M")
+        Button16.Enabled = (lblMemory.Text = "M")
 
         'Have we just pressed a binary operator key ("+", "-", "*" or "/") or another function key ("sq" or "sqrt")?
         If State = StateType.StateInNumber AndAlso tOperator <> OperatorType.OperatorNothing Then _
                     Calculate()
         State = StateType.StateInOperator
         ' A zero memory gets the short message, without the stored value.
-        If CDbl(fMValue.ToString) = 0 Then _
+        If fMValue = 0 Then _
           ToolStripStatusLabel1.Text = "메모리에 값을 더합니다." : Exit Sub
 
         ToolStripStatusLabel1.Text = "메모리에 저장된 " & CStr(Val(fMValue)) & " 에 결과 값을 더합니다."
@@ -296,14 +296,14 @@ Partial Public Class MainForm
             fMValue -= fCurValue
         End If
         lblMemory.Text = IIf(fMValue <> Nothing, "M", "")
-        Button16.Enabled = CBool(lblMemory.Text = "M")
+        Button16.Enabled = (lblMemory.Text = "M")
 
         'Have we just pressed a binary operator key ("+", "-", "*" or "/") or another function key ("sq" or "sqrt")?
         If State = StateType.StateInNumber AndAlso tOperator <> OperatorType.OperatorNothing Then _
             Calculate()
         State = StateType.StateInOperator
 
-        If CDbl(fMValue.ToString) = 0 Then _
+        If fMValue = 0 Then _
             ToolStripStatusLabel1.Text = "메모리에서 값을 뺍니다." : Exit Sub
 
         ToolStripStatusLabel1.Text = "메모리에 저장된 " & CStr(Val(fMValue)) & " 에서 결과 값을 뺍니다."
@@ -318,7 +318,7 @@ Partial Public Class MainForm
         End If
 
         lblMemory.Text = IIf(fMValue <> Nothing, "M", "")
-        Button16.Enabled = CBool(lblMemory.Text = "M")
+        Button16.Enabled = (lblMemory.Text = "M")
 
         'Have we just pressed a binary operator key ("+", "-", "*" or "/") or another function key ("sq" or "sqrt")?
         If State = StateType.StateInNumber AndAlso tOperator <> OperatorType.OperatorNothing Then _
@@ -376,12 +376,12 @@ Partial Public Class MainForm
         ' Show alone leaves a minimized window minimized, so it is restored first.
         If FrmExcel.WindowState = FormWindowState.Minimized Then _
             FrmExcel.WindowState = FormWindowState.Normal : FrmExcel.Select()
-        FrmExcel.Show() : FrmExcel.Select() : FlashIcon(CInt(FrmExcel.Handle), 7)
+        FrmExcel.Show() : FrmExcel.Select() : FlashIcon(FrmExcel.Handle, 7)
     End Sub
     Private Sub 함수쟁이ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 함수쟁이ToolStripMenuItem.Click
         If FrmFunction.WindowState = FormWindowState.Minimized Then _
                FrmFunction.WindowState = FormWindowState.Normal : FrmFunction.Select()
-        FrmFunction.Show() : FrmFunction.Select() : FlashIcon(CInt(FrmFunction.Handle), 7)
+        FrmFunction.Show() : FrmFunction.Select() : FlashIcon(FrmFunction.Handle, 7)
     End Sub
     Private Function _ChangeNumberBaseTo10(ByRef sNumber As String, ByVal Base As Integer, _
                         Optional ByVal bIntPart As Boolean = True) As Double
@@ -580,23 +580,23 @@ Partial Public Class MainForm
         ' RadioButton8 scales by π/180 (degrees) and RadioButton5 by π/200 (400 per turn). With
         ' neither checked, the value is taken as radians. Example: 90 with RadioButton8 gives π/2,
         ' so Sin returns 1.
-        If RadioButton8.Checked Then dblTemp *= (3.14159265358979 / CDbl(180))
-        If RadioButton5.Checked Then dblTemp *= ((3.14159265358979 / CDbl(200)))
+        If RadioButton8.Checked Then dblTemp *= 3.14159265358979 / 180
+        If RadioButton5.Checked Then dblTemp *= 3.14159265358979 / 200
         fCurValue = Math.Cos(dblTemp) : ApplyDouble() : Record = Nothing
 
     End Sub
 
     Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         Dim dblTemp As Double = fCurValue
-        If RadioButton8.Checked Then dblTemp *= (3.14159265358979 / CDbl(180))
-        If RadioButton5.Checked Then dblTemp *= ((3.14159265358979 / CDbl(200)))
+        If RadioButton8.Checked Then dblTemp *= 3.14159265358979 / 180
+        If RadioButton5.Checked Then dblTemp *= 3.14159265358979 / 200
         fCurValue = Math.Sin(dblTemp) : ApplyDouble() : Record = Nothing
     End Sub
 
     Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         Dim dblTemp As Double = fCurValue
-        If RadioButton8.Checked Then dblTemp *= (3.14159265358979 / CDbl(180))
-        If RadioButton5.Checked Then dblTemp *= ((3.14159265358979 / CDbl(200)))
+        If RadioButton8.Checked Then dblTemp *= 3.14159265358979 / 180
+        If RadioButton5.Checked Then dblTemp *= 3.14159265358979 / 200
         ' The literal π is inexact, so Tan of 90 degrees is a very large finite number, not an
         ' error. Likewise Cos of 90 degrees is a tiny non-zero value.
         fCurValue = Math.Tan(dblTemp) : ApplyDouble() : Record = Nothing
@@ -615,10 +615,7 @@ Partial Public Class MainForm
 #End Region
 #Region "엑셀 및 자동완성 항목표시"
     Private Sub 히스토리삭제ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 히스토리삭제ToolStripMenuItem.Click
-        Dim p = MessageBoxButtons.YesNo
-        Dim c = MessageBoxIcon.Question
-        Dim r = MessageBox.Show("모든 계산기에 저장된 히스토리를 삭제합니다." & vbCrLf & "계속하시겠습니까?", Application.ProductName, p, c)
-        If r = DialogResult.Yes Then
+        If MessageBox.Show("모든 계산기에 저장된 히스토리를 삭제합니다." & vbCrLf & "계속하시겠습니까?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             txtEval.AutoCompleteCustomSource.Clear()
             ' Referring to FrmFunction and FrmExcel uses the VB default instances, which creates
             ' those forms if they do not exist yet.

@@ -62,7 +62,7 @@ Partial Public Class MainForm
         fState.dwFlags = Flags
         fState.dwTimeout = 500
         fState.uCount = 3
-        Dim retval As Integer = FlashWindowEx(fState)
+        FlashWindowEx(fState)
     End Sub
 
     Public OldValue As Long = 0
