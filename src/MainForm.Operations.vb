@@ -141,7 +141,7 @@ Partial Public Class MainForm
         'Show the user which operator is
         lblOperator.Text = "Mod"
 
-        'Reset take
+        'Reset record
         Record = Nothing
     End Sub
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
