@@ -2,8 +2,8 @@ Public Class FrmExcelSettings
 
     ''' <summary>
     ''' One slot per statistic, indices 0 to 11, in a fixed order: SUM, AVERAGE, GEOMEAN, HARMEAN,
-    ''' STDEV, STDEVP, VAR, VARP, MODE, MIN, MED, MAX. Load, Cancel and FormClosing depend on this
-    ''' order, so a new checkbox needs a new slot in all three places.
+    ''' STDEV, STDEVP, VAR, VARP, MODE, MIN, MED, MAX. Load and FormClosing depend on this order, so
+    ''' a new checkbox needs a new slot in both places.
     ''' </summary>
     Private excelFuncSettings(11) As Boolean
 
@@ -17,29 +17,17 @@ Public Class FrmExcelSettings
     End Sub
 
     ''' <summary>
-    ''' Escape also lands here, because the form's CancelButton is this button. Each assignment
-    ''' below raises CheckedChanged, which refreshes the toggle label and the MODE warning.
+    ''' Escape also lands here, because the form's CancelButton is this button. Closing without OK
+    ''' puts the boxes back in FrmExcelSettings_FormClosing.
     ''' </summary>
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
-        SUMCheckBox.Checked = excelFuncSettings(0)
-        AVERAGECheckBox.Checked = excelFuncSettings(1)
-        GEOMEANCheckBox.Checked = excelFuncSettings(2)
-        HARMEANCheckBox.Checked = excelFuncSettings(3)
-        STDEVCheckBox.Checked = excelFuncSettings(4)
-        STDEVPCheckBox.Checked = excelFuncSettings(5)
-        VARCheckBox.Checked = excelFuncSettings(6)
-        VARPCheckBox.Checked = excelFuncSettings(7)
-        MODECheckBox.Checked = excelFuncSettings(8)
-        MINCheckBox.Checked = excelFuncSettings(9)
-        MEDCheckBox.Checked = excelFuncSettings(10)
-        MAXCheckBox.Checked = excelFuncSettings(11)
         DialogResult = Windows.Forms.DialogResult.Cancel
         Close()
     End Sub
 
     ''' <summary>
-    ''' The window's close box cancels too, so it also puts the boxes back as Cancel does; only OK
-    ''' keeps the changes.
+    ''' Cancel and the window's close box both put the boxes back; only OK keeps the changes. Each
+    ''' assignment raises CheckedChanged, which refreshes the toggle label and the MODE warning.
     ''' </summary>
     Private Sub FrmExcelSettings_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If DialogResult = Windows.Forms.DialogResult.OK Then Exit Sub
